@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Button16 As Button
+    Friend WithEvents Button15 As Button
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents TextBox57 As TextBox
+    Friend WithEvents TextBox62 As TextBox
+    Friend WithEvents TextBox56 As TextBox
+    Friend WithEvents TextBox61 As TextBox
+    Friend WithEvents Label97 As Label
+    Friend WithEvents TextBox52 As TextBox
+    Friend WithEvents Label102 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents TextBox51 As TextBox
+    Friend WithEvents Label85 As Label
+    Friend WithEvents Label96 As Label
+    Friend WithEvents Label92 As Label
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Label55 As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label91 As Label
+    Friend WithEvents Label82 As Label
+    Friend WithEvents TextBox55 As TextBox
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label95 As Label
+    Friend WithEvents TextBox60 As TextBox
+    Friend WithEvents Label100 As Label
+    Friend WithEvents Label50 As Label
+    Friend WithEvents TextBox50 As TextBox
+    Friend WithEvents Label79 As Label
+    Friend WithEvents Label90 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Button17 As Button
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Button19 As Button
+    Friend WithEvents Button18 As Button
+    Friend WithEvents Label10 As Label
+    Friend WithEvents TextBox54 As TextBox
+    Friend WithEvents TextBox53 As TextBox
+    Friend WithEvents TextBox59 As TextBox
+    Friend WithEvents TextBox64 As TextBox
+    Friend WithEvents TextBox58 As TextBox
+End Class
