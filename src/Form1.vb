@@ -17,7 +17,35 @@ Partial Public Class Form1
 
     Public Sub New()
         InitializeComponent()
+        ' Each layout is chosen by setting MaximumSize and MinimumSize, which .NET's Windows Forms
+        ' also applies to AutoSize. Mono's Form grows an AutoSize window past them to fit
+        ' GroupBox5, so the window is sized by the two properties below alone.
+        AutoSize = False
     End Sub
+
+    ''' <summary>
+    ''' Fits the height into the new limit at once, as .NET's Windows Forms does. Mono's Form only
+    ''' hands the limits to the window manager. Every layout keeps the width at 405.
+    ''' </summary>
+    Public Overrides Property MaximumSize As Size
+        Get
+            Return MyBase.MaximumSize
+        End Get
+        Set(value As Size)
+            MyBase.MaximumSize = value
+            If value.Height > 0 And Height > value.Height Then Height = value.Height
+        End Set
+    End Property
+
+    Public Overrides Property MinimumSize As Size
+        Get
+            Return MyBase.MinimumSize
+        End Get
+        Set(value As Size)
+            MyBase.MinimumSize = value
+            If Height < value.Height Then Height = value.Height
+        End Set
+    End Property
 
     ''' <summary>
     ''' Recomputes every row from the base in TextBox1. Each row's price is derived independently
