@@ -540,12 +540,12 @@ Partial Public Class Form1
 
     End Function
     Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
-        ' The checked state selects Kospi_Price and the unchecked state selects Kosdak_Price.
-        ' Focus then moves to TextBox6.
+        ' The checked state selects Kosdak_Price and the unchecked state selects Kospi_Price, as in
+        ' Button7_Click. Focus then moves to TextBox6.
         If CheckBox2.CheckState = CheckState.Checked Then
-            Kospi_Price()
-        Else
             Kosdak_Price()
+        Else
+            Kospi_Price()
         End If
         TextBox6.Select()
     End Sub
