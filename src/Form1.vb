@@ -17,15 +17,12 @@ Partial Public Class Form1
 
     Public Sub New()
         InitializeComponent()
-        ' Each layout is chosen by setting MaximumSize and MinimumSize, which .NET's Windows Forms
-        ' also applies to AutoSize. Mono's Form grows an AutoSize window past them to fit
-        ' GroupBox5, so the window is sized by the two properties below alone.
-        AutoSize = False
     End Sub
 
     ''' <summary>
-    ''' Fits the height into the new limit at once, as .NET's Windows Forms does. Mono's Form only
-    ''' hands the limits to the window manager. Every layout keeps the width at 405.
+    ''' Each layout is chosen by setting MaximumSize and MinimumSize, and .NET's Windows Forms keeps
+    ''' the window's bounds inside them. Mono's Form only hands them to the window manager, so the
+    ''' two properties and SetBoundsCore below keep the bounds inside them here.
     ''' </summary>
     Public Overrides Property MaximumSize As Size
         Get
@@ -33,7 +30,7 @@ Partial Public Class Form1
         End Get
         Set(value As Size)
             MyBase.MaximumSize = value
-            If value.Height > 0 And Height > value.Height Then Height = value.Height
+            SetBoundsCore(Left, Top, Width, Height, BoundsSpecified.Size)
         End Set
     End Property
 
@@ -43,9 +40,15 @@ Partial Public Class Form1
         End Get
         Set(value As Size)
             MyBase.MinimumSize = value
-            If Height < value.Height Then Height = value.Height
+            SetBoundsCore(Left, Top, Width, Height, BoundsSpecified.Size)
         End Set
     End Property
+
+    Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+        If MaximumSize.Width > 0 Then width = Math.Min(width, MaximumSize.Width)
+        If MaximumSize.Height > 0 Then height = Math.Min(height, MaximumSize.Height)
+        MyBase.SetBoundsCore(x, y, Math.Max(width, MinimumSize.Width), Math.Max(height, MinimumSize.Height), specified)
+    End Sub
 
     ''' <summary>
     ''' Recomputes every row from the base in TextBox1. Each row's price is derived independently
