@@ -83,21 +83,18 @@ Partial Public Class Form1
         End If
 
         ' IsNumeric("") is False, so an empty TextBox2 is also set to "0" here. That fires
-        ' TextBox2_TextChanged, which recomputes Label3, and this call then returns without
-        ' refreshing the other rows.
+        ' TextBox2_TextChanged, which recomputes Label3, and this call then goes on to refresh
+        ' every row from the new base.
         If Not IsNumeric(TextBox2.Text) Then
             TextBox2.Text = 0
-            Return
         End If
 
         If Not IsNumeric(TextBox3.Text) Then
             TextBox3.Text = 0
-            Return
         End If
 
         If Not IsNumeric(TextBox4.Text) Then
             TextBox4.Text = 0
-            Return
         End If
 
         ' The text is converted to Double for this comparison. A base of 10,000,000,000 or more is
@@ -131,7 +128,7 @@ Partial Public Class Form1
 
         Dim dTmp As Double = 0
         ' dTmp is assigned in both branches for every row, so no percent carries over from the
-        ' field before. An empty field counts as 0% and shows the base price.
+        ' field before. An empty or non-numeric field counts as 0% and shows the base price.
         If Not TextBox3.Text = "" Then dTmp = TextBox3.Text Else dTmp = 0
         num상1 = 기준가 + ((기준가) * (dTmp / 100))
         If num상1 < 기준가 Then
@@ -155,7 +152,7 @@ Partial Public Class Form1
         Label6.Text = Format(num상2, "#,###")
 
 
-        If Not TextBox50.Text = "" Then dTmp = TextBox50.Text Else dTmp = 0
+        If IsNumeric(TextBox50.Text) Then dTmp = TextBox50.Text Else dTmp = 0
         num상3 = 기준가 + ((기준가) * (dTmp / 100))
         If num상3 < 기준가 Then
             Label90.ForeColor = Color.MediumBlue
@@ -164,7 +161,7 @@ Partial Public Class Form1
         End If
         Label90.Text = Format(num상3, "#,###")
 
-        If Not TextBox51.Text = "" Then dTmp = TextBox51.Text Else dTmp = 0
+        If IsNumeric(TextBox51.Text) Then dTmp = TextBox51.Text Else dTmp = 0
         num상4 = 기준가 + ((기준가) * (dTmp / 100))
         If num상4 < 기준가 Then
             Label91.ForeColor = Color.MediumBlue
@@ -174,7 +171,7 @@ Partial Public Class Form1
         Label91.Text = Format(num상4, "#,###")
 
 
-        If Not TextBox52.Text = "" Then dTmp = TextBox52.Text Else dTmp = 0
+        If IsNumeric(TextBox52.Text) Then dTmp = TextBox52.Text Else dTmp = 0
         num상5 = 기준가 + ((기준가) * (dTmp / 100))
         If num상5 < 기준가 Then
             Label92.ForeColor = Color.MediumBlue
@@ -183,7 +180,7 @@ Partial Public Class Form1
         End If
         Label92.Text = Format(num상5, "#,###")
 
-        If Not TextBox53.Text = "" Then dTmp = TextBox53.Text Else dTmp = 0
+        If IsNumeric(TextBox53.Text) Then dTmp = TextBox53.Text Else dTmp = 0
         num상6 = 기준가 + ((기준가) * (dTmp / 100))
         If num상6 < 기준가 Then
             Label93.ForeColor = Color.MediumBlue
@@ -193,7 +190,7 @@ Partial Public Class Form1
         Label93.Text = Format(num상6, "#,###")
 
 
-        If Not TextBox54.Text = "" Then dTmp = TextBox54.Text Else dTmp = 0
+        If IsNumeric(TextBox54.Text) Then dTmp = TextBox54.Text Else dTmp = 0
         num상7 = 기준가 + ((기준가) * (dTmp / 100))
         If num상7 < 기준가 Then
             Label94.ForeColor = Color.MediumBlue
@@ -202,7 +199,7 @@ Partial Public Class Form1
         End If
         Label94.Text = Format(num상7, "#,###")
 
-        If Not TextBox55.Text = "" Then dTmp = TextBox55.Text Else dTmp = 0
+        If IsNumeric(TextBox55.Text) Then dTmp = TextBox55.Text Else dTmp = 0
         num상8 = 기준가 + ((기준가) * (dTmp / 100))
         If num상8 < 기준가 Then
             Label95.ForeColor = Color.MediumBlue
@@ -211,7 +208,7 @@ Partial Public Class Form1
         End If
         Label95.Text = Format(num상8, "#,###")
 
-        If Not TextBox56.Text = "" Then dTmp = TextBox56.Text Else dTmp = 0
+        If IsNumeric(TextBox56.Text) Then dTmp = TextBox56.Text Else dTmp = 0
         num상9 = 기준가 + ((기준가) * (dTmp / 100))
         If num상9 < 기준가 Then
             Label96.ForeColor = Color.MediumBlue
@@ -220,7 +217,7 @@ Partial Public Class Form1
         End If
         Label96.Text = Format(num상9, "#,###")
 
-        If Not TextBox57.Text = "" Then dTmp = TextBox57.Text Else dTmp = 0
+        If IsNumeric(TextBox57.Text) Then dTmp = TextBox57.Text Else dTmp = 0
         num상10 = 기준가 + ((기준가) * (dTmp / 100))
         If num상10 < 기준가 Then
             Label97.ForeColor = Color.MediumBlue
@@ -229,7 +226,7 @@ Partial Public Class Form1
         End If
         Label97.Text = Format(num상10, "#,###")
 
-        If Not TextBox58.Text = "" Then dTmp = TextBox58.Text Else dTmp = 0
+        If IsNumeric(TextBox58.Text) Then dTmp = TextBox58.Text Else dTmp = 0
         num상11 = 기준가 + ((기준가) * (dTmp / 100))
         If num상11 < 기준가 Then
             Label98.ForeColor = Color.MediumBlue
@@ -238,7 +235,7 @@ Partial Public Class Form1
         End If
         Label98.Text = Format(num상11, "#,###")
 
-        If Not TextBox59.Text = "" Then dTmp = TextBox59.Text Else dTmp = 0
+        If IsNumeric(TextBox59.Text) Then dTmp = TextBox59.Text Else dTmp = 0
         num상12 = 기준가 + ((기준가) * (dTmp / 100))
         If num상12 < 기준가 Then
             Label99.ForeColor = Color.MediumBlue
@@ -247,7 +244,7 @@ Partial Public Class Form1
         End If
         Label99.Text = Format(num상12, "#,###")
 
-        If Not TextBox60.Text = "" Then dTmp = TextBox60.Text Else dTmp = 0
+        If IsNumeric(TextBox60.Text) Then dTmp = TextBox60.Text Else dTmp = 0
         num상13 = 기준가 + ((기준가) * (dTmp / 100))
         If num상13 < 기준가 Then
             Label100.ForeColor = Color.MediumBlue
@@ -256,7 +253,7 @@ Partial Public Class Form1
         End If
         Label100.Text = Format(num상13, "#,###")
 
-        If Not TextBox61.Text = "" Then dTmp = TextBox61.Text Else dTmp = 0
+        If IsNumeric(TextBox61.Text) Then dTmp = TextBox61.Text Else dTmp = 0
         num상14 = 기준가 + ((기준가) * (dTmp / 100))
         If num상14 < 기준가 Then
             Label101.ForeColor = Color.MediumBlue
@@ -265,7 +262,7 @@ Partial Public Class Form1
         End If
         Label101.Text = Format(num상14, "#,###")
 
-        If Not TextBox62.Text = "" Then dTmp = TextBox62.Text Else dTmp = 0
+        If IsNumeric(TextBox62.Text) Then dTmp = TextBox62.Text Else dTmp = 0
         num상15 = 기준가 + ((기준가) * (dTmp / 100))
         If num상15 < 기준가 Then
             Label102.ForeColor = Color.MediumBlue
@@ -274,7 +271,7 @@ Partial Public Class Form1
         End If
         Label102.Text = Format(num상15, "#,###")
 
-        If Not TextBox63.Text = "" Then dTmp = TextBox63.Text Else dTmp = 0
+        If IsNumeric(TextBox63.Text) Then dTmp = TextBox63.Text Else dTmp = 0
         num상16 = 기준가 + ((기준가) * (dTmp / 100))
         If num상16 < 기준가 Then
             Label103.ForeColor = Color.MediumBlue
@@ -283,7 +280,7 @@ Partial Public Class Form1
         End If
         Label103.Text = Format(num상16, "#,###")
 
-        If Not TextBox64.Text = "" Then dTmp = TextBox64.Text Else dTmp = 0
+        If IsNumeric(TextBox64.Text) Then dTmp = TextBox64.Text Else dTmp = 0
         ' num상16 is reused for TextBox64. Label103 was already written, so overwriting it changes
         ' nothing shown.
         num상16 = 기준가 + ((기준가) * (dTmp / 100))

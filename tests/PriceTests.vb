@@ -23,6 +23,9 @@ Public Class PriceTests
             Assert.Equal("12,345.7", w("TextBox1").Text)
             w.Press(Keys.F1)
             Assert.Equal("TextBox1", w.Focused)
+            w("TextBox2").Text = ""
+            w("TextBox1").Text = "20000"
+            Assert.Equal("21,400", w("Label4").Text)
         End Using
     End Sub
 
@@ -68,6 +71,10 @@ Public Class PriceTests
             w("TextBox64").Text = "25"
             Assert.Equal("18,000", w("Label90").Text)
             Assert.Equal("25,000", w("Label104").Text)
+            w("TextBox51").Text = "-"
+            w("TextBox1").Text = "30000"
+            Assert.Equal("27,000", w("Label90").Text)
+            Assert.Equal("30,000", w("Label91").Text)
             For i As Integer = 51 To 65
                 w.Type(ChrW(13))
                 Assert.Equal("TextBox" & If(i = 65, 50, i), w.Focused)
