@@ -257,8 +257,8 @@ Partial Public Class Form1
 
         ' The number of shares the amount buys, dropping any fraction. For example, 3 in units of
         ' 1,000,000 at 12,300 is 3,000,000 / 12,300 = 243.9, shown as 243. Under "#,###" a count
-        ' of 0 shows as blank.
-        c수량 = Math.Truncate(c비중 / c급액)
+        ' of 0 shows as blank, and a price of 0 leaves the count at 0.
+        If c급액 <> 0 Then c수량 = Math.Truncate(c비중 / c급액)
 
         Label18.Text = Format(c수량, "#,###")
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
 
         ' Same count as in TextBox7_TextChanged: the amount times the unit, divided by the price,
         ' truncated.
-        c수량 = Math.Truncate(c비중 / c급액)
+        If c급액 <> 0 Then c수량 = Math.Truncate(c비중 / c급액)
 
         Label18.Text = Format(c수량, "#,###")
 
@@ -491,11 +491,11 @@ Partial Public Class Form1
         Select Case dValue
             Case Is < 1000
                 nUnit = 1
-            Case 1000 To 4999
+            Case Is < 5000
                 nUnit = 5
-            Case 5000 To 9999
+            Case Is < 10000
                 nUnit = 10
-            Case 10000 To 49999
+            Case Is < 50000
                 nUnit = 50
             Case Is >= 50000
                 nUnit = 100
@@ -546,15 +546,15 @@ Partial Public Class Form1
         Select Case dValue
             Case Is < 1000
                 nUnit = 1
-            Case 1000 To 4999
+            Case Is < 5000
                 nUnit = 5
-            Case 5000 To 9999
+            Case Is < 10000
                 nUnit = 10
-            Case 10000 To 49999
+            Case Is < 50000
                 nUnit = 50
-            Case 50000 To 99999
+            Case Is < 100000
                 nUnit = 100
-            Case 100000 To 499999
+            Case Is < 500000
                 nUnit = 500
             Case Is >= 500000
                 nUnit = 1000

@@ -33,6 +33,7 @@ Public Class TickTests
     <Theory>
     <InlineData(False, "999", "999", "1")>
     <InlineData(False, "4999", "4,995", "5")>
+    <InlineData(False, "4999.5", "4,995", "5")>
     <InlineData(False, "9999", "9,990", "10")>
     <InlineData(False, "49999", "49,950", "50")>
     <InlineData(False, "99999", "99,900", "100")>
@@ -40,6 +41,7 @@ Public Class TickTests
     <InlineData(False, "500000", "500,000", "1000")>
     <InlineData(True, "1000", "1,000", "5")>
     <InlineData(True, "49999", "49,950", "50")>
+    <InlineData(True, "9999.5", "9,990", "10")>
     <InlineData(True, "500999", "500,900", "100")>
     Public Sub F7RoundsWithTheTableOfTheMarket(kosdaq As Boolean, price As String, rounded As String, tick As String)
         Using w As New Window()
