@@ -120,7 +120,8 @@ Partial Public Class Form1
             ' The result stays in the entry box, so an operator key pressed next takes it as the
             ' first operand and chains the calculation.
             TextBox_Value.Text = Format(num3, "#,##0.####")
-            ' The caret goes to position 15, the entry length limit, which puts it at the end.
+            ' The caret goes to position 15, the entry length limit, which puts it at the end of a
+            ' result of up to 15 characters.
             TextBox_Value.SelectionStart = 15
             ' With status "COMP" and no operator pending, the next digit key starts a fresh
             ' calculation.
@@ -159,16 +160,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Entries are capped at 15 characters, and pasted text is truncated to that length. A box
-    ''' holding only an operator character is emptied so the character cannot become an operand.
+    ''' Entries are capped at 15 characters, and pasted text is truncated to that length. A result
+    ''' shown after Enter (Label23 "=") is not cut. A box holding only an operator character, or
+    ''' the "=" that the unshifted plus key types, is emptied so it cannot become an operand.
     ''' </summary>
     Private Sub TextBox_Value_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox_Value.TextChanged
         Dim st As String = TextBox_Value.Text
-        If st.Length > 15 Then
+        If st.Length > 15 And Label23.Text <> "=" Then
             TextBox_Value.Text = st.Substring(0, 15)
             TextBox_Value.SelectionStart = 15
         End If
-        If TextBox_Value.Text = "*" Or TextBox_Value.Text = "/" Or TextBox_Value.Text = "+" Or TextBox_Value.Text = "-" Then
+        If TextBox_Value.Text = "*" Or TextBox_Value.Text = "/" Or TextBox_Value.Text = "+" Or TextBox_Value.Text = "-" Or TextBox_Value.Text = "=" Then
             TextBox_Value.Text = ""
         End If
     End Sub

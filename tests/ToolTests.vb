@@ -42,6 +42,11 @@ Public Class ToolTests
             w.Press(Keys.Enter)
             Assert.Equal("15", w("TextBox_Value").Text)
             Assert.Equal("12 + 3 =", w("Label24").Text)
+            w.Press(Keys.Oemplus)
+            w("TextBox_Value").Text &= "="
+            w("TextBox_Value").Text &= "5"
+            w.Press(Keys.Enter)
+            Assert.Equal("20", w("TextBox_Value").Text)
         End Using
     End Sub
 
@@ -66,6 +71,12 @@ Public Class ToolTests
             w("TextBox_Value").Text = "2"
             w.Press(Keys.Enter)
             Assert.Equal("3.5", w("TextBox_Value").Text)
+            w.Press(Keys.D1)
+            w("TextBox_Value").Text = "1234567890"
+            w.Press(Keys.Multiply)
+            w("TextBox_Value").Text = "1000"
+            w.Press(Keys.Enter)
+            Assert.Equal("1,234,567,890,000", w("TextBox_Value").Text)
         End Using
     End Sub
 
