@@ -366,9 +366,10 @@ Partial Public Class Form1
     Private Sub TextBox10_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox10.TextChanged
         Dim L, m, t As Double
 
-        ' Any non-numeric text becomes 0, including an empty box, and this raises TextChanged
-        ' again with "0".
-        If Not IsNumeric(TextBox10.Text) Then TextBox10.Text = 0
+        ' Any non-numeric text other than an empty box becomes 0, and this raises TextChanged
+        ' again with "0". An emptied box stays empty, so the next digit typed is not put before
+        ' a 0.
+        If Not IsNumeric(TextBox10.Text) And Not TextBox10.Text = "" Then TextBox10.Text = 0
         If Not TextBox9.Text = "" Then m = TextBox9.Text Else m = 0
         ' A row's second value counts only when its first box is neither empty nor "0". Example:
         ' 10 and 5000 give an amount of "50,000".
@@ -396,7 +397,7 @@ Partial Public Class Form1
     Private Sub TextBox12_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox12.TextChanged
         Dim L, m, t As Double
 
-        If Not IsNumeric(TextBox12.Text) Then TextBox12.Text = 0
+        If Not IsNumeric(TextBox12.Text) And Not TextBox12.Text = "" Then TextBox12.Text = 0
         If Not TextBox11.Text = "" Then m = TextBox11.Text Else m = 0
         If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then t = TextBox12.Text Else t = 0
 
@@ -418,7 +419,7 @@ Partial Public Class Form1
     Private Sub TextBox14_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox14.TextChanged
         Dim L, m, t As Double
 
-        If Not IsNumeric(TextBox14.Text) Then TextBox14.Text = 0
+        If Not IsNumeric(TextBox14.Text) And Not TextBox14.Text = "" Then TextBox14.Text = 0
         If Not TextBox13.Text = "" Then m = TextBox13.Text Else m = 0
         If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then t = TextBox14.Text Else t = 0
 
@@ -440,7 +441,7 @@ Partial Public Class Form1
     Private Sub TextBox9_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox9.TextChanged
         Dim L, m, t As Double
 
-        If Not IsNumeric(TextBox9.Text) Then TextBox9.Text = 0
+        If Not IsNumeric(TextBox9.Text) And Not TextBox9.Text = "" Then TextBox9.Text = 0
         If Not TextBox9.Text = "" Then m = TextBox9.Text Else m = 0
         If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then t = TextBox10.Text Else t = 0
 
@@ -461,7 +462,7 @@ Partial Public Class Form1
     Private Sub TextBox11_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox11.TextChanged
         Dim L, m, t As Double
 
-        If Not IsNumeric(TextBox11.Text) Then TextBox11.Text = 0
+        If Not IsNumeric(TextBox11.Text) And Not TextBox11.Text = "" Then TextBox11.Text = 0
         If Not TextBox11.Text = "" Then m = TextBox11.Text Else m = 0
         If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then t = TextBox12.Text Else t = 0
 
@@ -482,7 +483,7 @@ Partial Public Class Form1
     Private Sub TextBox13_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox13.TextChanged
         Dim L, m, t As Double
 
-        If Not IsNumeric(TextBox13.Text) Then TextBox13.Text = 0
+        If Not IsNumeric(TextBox13.Text) And Not TextBox13.Text = "" Then TextBox13.Text = 0
         If Not TextBox13.Text = "" Then m = TextBox13.Text Else m = 0
         If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then t = TextBox14.Text Else t = 0
 

@@ -295,10 +295,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox18_TextChanged(sender As Object, e As EventArgs) Handles TextBox18.TextChanged
-        ' Here non-numeric text becomes "0" rather than empty. That assignment re-runs this
-        ' handler with "0" before the rest of this call continues, so the totals are computed
-        ' twice.
-        If Not IsNumeric(TextBox18.Text) Then TextBox18.Text = 0
+        ' Here non-numeric text other than an empty box becomes "0" rather than empty. That
+        ' assignment re-runs this handler with "0" before the rest of this call continues, so the
+        ' totals are computed twice. An emptied box stays empty, so the next digit typed is not
+        ' put before a 0.
+        If Not IsNumeric(TextBox18.Text) And TextBox18.Text <> "" Then TextBox18.Text = 0
         Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
         Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
         Dim dblSellN1 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
@@ -318,7 +319,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox20_TextChanged(sender As Object, e As EventArgs) Handles TextBox20.TextChanged
-        If Not IsNumeric(TextBox20.Text) Then TextBox20.Text = 0
+        If Not IsNumeric(TextBox20.Text) And TextBox20.Text <> "" Then TextBox20.Text = 0
         Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
         Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
         Dim dblSellN2 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
@@ -336,7 +337,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox22_TextChanged(sender As Object, e As EventArgs) Handles TextBox22.TextChanged
-        If Not IsNumeric(TextBox22.Text) Then TextBox22.Text = 0
+        If Not IsNumeric(TextBox22.Text) And TextBox22.Text <> "" Then TextBox22.Text = 0
         Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
         Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
         Dim dblSellN3 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
@@ -357,9 +358,9 @@ Partial Public Class Form1
     ''' Handles row one's first field, so a change on either side of the row refreshes Label40.
     ''' </summary>
     Private Sub TextBox15_TextChanged(sender As Object, e As EventArgs) Handles TextBox15.TextChanged
-        ' Non-numeric text becomes "0", which re-raises this handler. The nested run computes
-        ' Label40 first, then this call repeats it.
-        If Not IsNumeric(TextBox15.Text) Then TextBox15.Text = 0
+        ' Non-numeric text other than an empty box becomes "0", which re-raises this handler. The
+        ' nested run computes Label40 first, then this call repeats it.
+        If Not IsNumeric(TextBox15.Text) And TextBox15.Text <> "" Then TextBox15.Text = 0
         Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
         dblBuyN = If(TextBox15.Text <> "", CDbl(TextBox15.Text), 0)
         Dim dblSellN0 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)

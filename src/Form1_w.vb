@@ -12,8 +12,8 @@ Partial Public Class Form1
         Dim 매입단가, 매입수량, 매입금액 As Double
         Dim 손익 As Double
         ' Setting the text inside its own TextChanged handler re-raises this handler. The second
-        ' pass sees "0", which is numeric, so it stops there.
-        If IsNumeric(TextBox17.Text) = False Then
+        ' pass sees "0", which is numeric, so it stops there. An emptied box stays empty.
+        If IsNumeric(TextBox17.Text) = False And TextBox17.Text <> "" Then
             TextBox17.Text = 0
         End If
         If TextBox17.Text <> "" Then
@@ -58,8 +58,9 @@ Partial Public Class Form1
         Dim 목표단가, 목표수량, 목표금액 As Double
         Dim 매입단가, 매입수량, 매입금액 As Double
         Dim 손익 As Double
-        ' Non-numeric input is replaced by "0", which re-raises this handler.
-        If IsNumeric(TextBox19.Text) = False Then
+        ' Non-numeric input other than an empty box is replaced by "0", which re-raises this
+        ' handler.
+        If IsNumeric(TextBox19.Text) = False And TextBox19.Text <> "" Then
             TextBox19.Text = 0
         End If
         If TextBox19.Text <> "" Then
@@ -100,8 +101,9 @@ Partial Public Class Form1
         Dim 목표단가, 목표수량, 목표금액 As Double
         Dim 매입단가, 매입수량, 매입금액 As Double
         Dim 손익 As Double
-        ' Non-numeric input is replaced by "0", which re-raises this handler.
-        If IsNumeric(TextBox21.Text) = False Then
+        ' Non-numeric input other than an empty box is replaced by "0", which re-raises this
+        ' handler.
+        If IsNumeric(TextBox21.Text) = False And TextBox21.Text <> "" Then
             TextBox21.Text = 0
         End If
         If TextBox21.Text <> "" Then

@@ -27,6 +27,12 @@ Public Class AverageTests
             Assert.Equal("48,970", w("Label26").Text)
             Assert.Equal("22.26%", w("Label31").Text)
             Assert.Equal(Color.Crimson, w("Label26").ForeColor)
+            w("TextBox18").Text = ""
+            Assert.Equal("", w("TextBox18").Text)
+            Assert.Equal("10", w("TextBox29").Text)
+            w("TextBox12").Text = ""
+            Assert.Equal("", w("TextBox12").Text)
+            Assert.Equal("10", w("TextBox38").Text)
         End Using
     End Sub
 
