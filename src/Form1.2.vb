@@ -459,9 +459,9 @@ A1:
             ' converted implicitly, so an empty or non-numeric entry throws here.
             CheckBox1.CheckState = buffer19.ToString  '체크박스 체크 항상위1 상태 읽어오기
             CheckBox2.CheckState = buffer20.ToString  '체크박스 체크 주식시장 1 상태 읽어오기
-            ' When the stored X is negative, the window is placed at the screen origin.
+            ' When the stored X or Y is negative, the window is placed at the screen origin.
             ' Otherwise both X and Y are converted from text and must be numeric.
-            If Val(buffer21.ToString) < 0 And Val(buffer21.ToString) < 0 Then
+            If Val(buffer21.ToString) < 0 Or Val(buffer22.ToString) < 0 Then
                 Me.Location = New Size(0, 0)
             Else
                 Me.Location = New Size(buffer21.ToString, buffer22.ToString)  '창의 위치 읽어오기

@@ -327,7 +327,7 @@ Partial Public Class Form1
             Label47.Text = Format(목표금액1, "#,##0")
             목표총금액 = 단가차이 - 물량
             손익 = 목표총금액 * 물량1 - (매입금액1 + 매입금액2 + 목표금액1)
-            총이익손실 = (손익 / (물량 * 물량1)) * 100
+            If 물량 <> 0 Then 총이익손실 = (손익 / (물량 * 물량1)) * 100
 
             ' Only a negative result is shown in blue. Zero takes the same colour as a profit.
             If 손익 < 0 Then
