@@ -10,10 +10,10 @@ Partial Public Class Form1
     ''' the same steps for Label102 to Label104.
     ''' </summary>
     Private Sub TextBox61_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox61.TextChanged
-        Dim a As Double
-        Dim b As Double
-        Dim c As Double
-        Dim temp As String
+        Dim num기준가 As Double
+        Dim num상0 As Double
+        Dim num상1 As Double
+        Dim str상1 As String
 
         ' With no base price or no percentage, the result label is cleared instead of
         ' computed.
@@ -29,27 +29,27 @@ Partial Public Class Form1
 
         ' Option Strict is off, so this is an implicit string-to-Double conversion. It throws
         ' if TextBox1 holds text that is not a number.
-        a = TextBox1.Text
+        num기준가 = TextBox1.Text
 
         If TextBox61.Text <> "" Then
-            ' A non-numeric percentage leaves c at its default of 0, so the label shows the
+            ' A non-numeric percentage leaves num상1 at its default of 0, so the label shows the
             ' base price unchanged.
             If IsNumeric(TextBox61.Text) = False Then
-                temp = TextBox61.Text
+                str상1 = TextBox61.Text
             Else
-                c = TextBox61.Text
+                num상1 = TextBox61.Text
             End If
         Else
-            c = 0
+            num상1 = 0
         End If
 
         ' This is the price after applying the percentage in TextBox61 to the unit price in
         ' TextBox1. For example, 10000 with -5 gives 9500, and 10000 with 3 gives 10300.
-        b = a + a * (c / 100)
+        num상0 = num기준가 + num기준가 * (num상1 / 100)
 
         ' A result below the base price is shown in blue and anything else in crimson. A
-        ' percentage of 0 leaves b equal to a, so it shows crimson.
-        If b < a Then
+        ' percentage of 0 leaves num상0 equal to num기준가, so it shows crimson.
+        If num상0 < num기준가 Then
             Label101.ForeColor = System.Drawing.Color.MediumBlue
         Else
             Label101.ForeColor = System.Drawing.Color.Crimson
@@ -57,7 +57,7 @@ Partial Public Class Form1
 
         ' The "#,###" pattern groups thousands and drops the fraction, so 10300.6 shows as
         ' "10,301". A result of exactly 0 shows as an empty label.
-        Label101.Text = Format(b, "#,###")
+        Label101.Text = Format(num상0, "#,###")
 A1:
     End Sub
 
@@ -66,10 +66,10 @@ A1:
     ''' result in Label102.
     ''' </summary>
     Private Sub TextBox62_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox62.TextChanged
-        Dim a As Double
-        Dim b As Double
-        Dim c As Double
-        Dim temp As String
+        Dim num기준가 As Double
+        Dim num상0 As Double
+        Dim num상1 As Double
+        Dim str상1 As String
 
         If TextBox1.Text = "" Then
             Label102.Text = ""
@@ -81,27 +81,27 @@ A1:
             GoTo A1
         End If
 
-        a = TextBox1.Text
+        num기준가 = TextBox1.Text
 
         If TextBox62.Text <> "" Then
             If IsNumeric(TextBox62.Text) = False Then
-                temp = TextBox62.Text
+                str상1 = TextBox62.Text
             Else
-                c = TextBox62.Text
+                num상1 = TextBox62.Text
             End If
         Else
-            c = 0
+            num상1 = 0
         End If
 
-        b = a + a * (c / 100)
+        num상0 = num기준가 + num기준가 * (num상1 / 100)
 
-        If b < a Then
+        If num상0 < num기준가 Then
             Label102.ForeColor = System.Drawing.Color.MediumBlue
         Else
             Label102.ForeColor = System.Drawing.Color.Crimson
         End If
 
-        Label102.Text = Format(b, "#,###")
+        Label102.Text = Format(num상0, "#,###")
 A1:
     End Sub
 
@@ -110,10 +110,10 @@ A1:
     ''' result in Label103.
     ''' </summary>
     Private Sub TextBox63_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox63.TextChanged
-        Dim a As Double
-        Dim b As Double
-        Dim c As Double
-        Dim temp As String
+        Dim num기준가 As Double
+        Dim num상0 As Double
+        Dim num상1 As Double
+        Dim str상1 As String
 
         If TextBox1.Text = "" Then
             Label103.Text = ""
@@ -125,27 +125,27 @@ A1:
             GoTo A1
         End If
 
-        a = TextBox1.Text
+        num기준가 = TextBox1.Text
 
         If TextBox63.Text <> "" Then
             If IsNumeric(TextBox63.Text) = False Then
-                temp = TextBox63.Text
+                str상1 = TextBox63.Text
             Else
-                c = TextBox63.Text
+                num상1 = TextBox63.Text
             End If
         Else
-            c = 0
+            num상1 = 0
         End If
 
-        b = a + a * (c / 100)
+        num상0 = num기준가 + num기준가 * (num상1 / 100)
 
-        If b < a Then
+        If num상0 < num기준가 Then
             Label103.ForeColor = System.Drawing.Color.MediumBlue
         Else
             Label103.ForeColor = System.Drawing.Color.Crimson
         End If
 
-        Label103.Text = Format(b, "#,###")
+        Label103.Text = Format(num상0, "#,###")
 A1:
     End Sub
 
@@ -154,10 +154,10 @@ A1:
     ''' result in Label104.
     ''' </summary>
     Private Sub TextBox64_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox64.TextChanged
-        Dim a As Double
-        Dim b As Double
-        Dim c As Double
-        Dim temp As String
+        Dim num기준가 As Double
+        Dim num상0 As Double
+        Dim num상1 As Double
+        Dim str상1 As String
 
         If TextBox1.Text = "" Then
             Label104.Text = ""
@@ -169,27 +169,27 @@ A1:
             GoTo A1
         End If
 
-        a = TextBox1.Text
+        num기준가 = TextBox1.Text
 
         If TextBox64.Text <> "" Then
             If IsNumeric(TextBox64.Text) = False Then
-                temp = TextBox64.Text
+                str상1 = TextBox64.Text
             Else
-                c = TextBox64.Text
+                num상1 = TextBox64.Text
             End If
         Else
-            c = 0
+            num상1 = 0
         End If
 
-        b = a + a * (c / 100)
+        num상0 = num기준가 + num기준가 * (num상1 / 100)
 
-        If b < a Then
+        If num상0 < num기준가 Then
             Label104.ForeColor = System.Drawing.Color.MediumBlue
         Else
             Label104.ForeColor = System.Drawing.Color.Crimson
         End If
 
-        Label104.Text = Format(b, "#,###")
+        Label104.Text = Format(num상0, "#,###")
 A1:
     End Sub
 
