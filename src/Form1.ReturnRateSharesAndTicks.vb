@@ -18,22 +18,16 @@ Partial Public Class Form1
     Friend WithEvents TextBox_Value As TextBox
 
     Private Sub TextBox5_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
-        Dim KeyAscii As Short
-
-        KeyAscii = Asc(e.KeyChar)
         ' Enter (13) moves to the partner box with its text selected, so typing replaces the text.
         ' Handled keeps the key from reaching this box.
-        If KeyAscii = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TextBox6.Select()
             TextBox6.SelectAll()
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox6_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox6.KeyPress
-        Dim KeyAscii As Short
-
-        KeyAscii = Asc(e.KeyChar)
-        If KeyAscii = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TextBox5.Select()
             TextBox5.SelectAll()
             e.Handled = True
@@ -315,20 +309,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox7_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
-        Dim KeyAscii As Short
-
-        KeyAscii = Asc(e.KeyChar)
-        If KeyAscii = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TextBox8.Select()
             TextBox8.SelectAll()
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox8_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
-        Dim KeyAscii As Short
-
-        KeyAscii = Asc(e.KeyChar)
-        If KeyAscii = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TextBox7.Select()
             TextBox7.SelectAll()
             e.Handled = True

@@ -198,7 +198,7 @@ A1:
     ''' first four boxes form one cycle.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox2.Select()
             TextBox2.SelectAll()
             ' Marking the key handled keeps the text box from processing the Enter character
@@ -208,7 +208,7 @@ A1:
     End Sub
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox3.Select()
             TextBox3.SelectAll()
             e.Handled = True
@@ -216,7 +216,7 @@ A1:
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox4.Select()
             TextBox4.SelectAll()
             e.Handled = True
@@ -224,7 +224,7 @@ A1:
     End Sub
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             ' TextBox4 wraps back to TextBox1, closing the cycle of the first four boxes.
             TextBox1.Select()
             TextBox1.SelectAll()
@@ -237,7 +237,7 @@ A1:
     ''' and back to TextBox50.
     ''' </summary>
     Private Sub TextBox50_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox50.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox51.Select()
             TextBox51.SelectAll()
             e.Handled = True
@@ -245,7 +245,7 @@ A1:
     End Sub
 
     Private Sub TextBox51_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox51.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox52.Select()
             TextBox52.SelectAll()
             e.Handled = True
@@ -253,7 +253,7 @@ A1:
     End Sub
 
     Private Sub TextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox52.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox53.Select()
             TextBox53.SelectAll()
             e.Handled = True
@@ -261,7 +261,7 @@ A1:
     End Sub
 
     Private Sub TextBox53_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox53.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox54.Select()
             TextBox54.SelectAll()
             e.Handled = True
@@ -269,7 +269,7 @@ A1:
     End Sub
 
     Private Sub TextBox54_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox54.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox55.Select()
             TextBox55.SelectAll()
             e.Handled = True
@@ -277,7 +277,7 @@ A1:
     End Sub
 
     Private Sub TextBox55_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox55.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox56.Select()
             TextBox56.SelectAll()
             e.Handled = True
@@ -285,7 +285,7 @@ A1:
     End Sub
 
     Private Sub TextBox56_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox56.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox57.Select()
             TextBox57.SelectAll()
             e.Handled = True
@@ -293,7 +293,7 @@ A1:
     End Sub
 
     Private Sub TextBox57_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox57.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox58.Select()
             TextBox58.SelectAll()
             e.Handled = True
@@ -301,7 +301,7 @@ A1:
     End Sub
 
     Private Sub TextBox58_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox58.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox59.Select()
             TextBox59.SelectAll()
             e.Handled = True
@@ -309,7 +309,7 @@ A1:
     End Sub
 
     Private Sub TextBox59_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox59.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox60.Select()
             TextBox60.SelectAll()
             e.Handled = True
@@ -317,7 +317,7 @@ A1:
     End Sub
 
     Private Sub TextBox60_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox60.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox61.Select()
             TextBox61.SelectAll()
             e.Handled = True
@@ -325,7 +325,7 @@ A1:
     End Sub
 
     Private Sub TextBox61_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox61.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox62.Select()
             TextBox62.SelectAll()
             e.Handled = True
@@ -333,7 +333,7 @@ A1:
     End Sub
 
     Private Sub TextBox62_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox62.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox63.Select()
             TextBox63.SelectAll()
             e.Handled = True
@@ -341,7 +341,7 @@ A1:
     End Sub
 
     Private Sub TextBox63_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox63.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             TextBox64.Select()
             TextBox64.SelectAll()
             e.Handled = True
@@ -349,7 +349,7 @@ A1:
     End Sub
 
     Private Sub TextBox64_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox64.KeyPress
-        If VB.Asc(e.KeyChar) = 13 Then
+        If VB.Asc(e.KeyChar) = Keys.Enter Then
             ' TextBox64 wraps back to TextBox50, closing the cycle of extra percentage boxes.
             TextBox50.Select()
             TextBox50.SelectAll()
@@ -594,7 +594,7 @@ A1:
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         '체크박스1이 체크되면 ON_TOP 시키고 아니면 빼줌
-        If CheckBox1.CheckState = 1 Then TopMost = True Else TopMost = False
+        If CheckBox1.CheckState = CheckState.Checked Then TopMost = True Else TopMost = False
         ' Focus returns to the unit price box, so typing can continue right after clicking the
         ' check box.
         TextBox1.Select()
