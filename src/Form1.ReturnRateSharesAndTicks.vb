@@ -456,10 +456,7 @@ Partial Public Class Form1
     Private Sub Kosdak_Price()
         Dim nUnit As Double ''단위
         Dim nQty As Double '버림부분
-        Dim noverQty As Double, 증가분 As Double
         Dim dValue As Double
-        Dim strValue As String
-        Dim iLen As Integer
 
         If TextBox6.Text = "" Then
             TextBox6.Select()
@@ -491,12 +488,10 @@ Partial Public Class Form1
 
         ' Rounds down to a whole tick: 12,345 with a tick of 50 leaves 45, giving 12,300.
         nQty = dValue Mod nUnit ''버림부분을 구함
-        noverQty = nUnit - nQty ''증가분을 구함
         dValue = dValue - nQty
 
 
-        strValue = Format(CDec(dValue), "#,##0")
-        TextBox6.Text = strValue
+        TextBox6.Text = Format(CDec(dValue), "#,##0")
         Label19.Text = nUnit
 
         Button7.ForeColor = Color.Crimson
@@ -514,10 +509,7 @@ Partial Public Class Form1
 
         Dim nUnit As Double ''단위
         Dim nQty As Double '버림부분
-        Dim noverQty As Double, 증가분 As Double
         Dim dValue As Double
-        Dim strValue As String
-        Dim iLen As Integer
 
         If TextBox6.Text = "" Then
             TextBox6.Select()
@@ -550,17 +542,11 @@ Partial Public Class Form1
 
         ' Rounds down to a whole tick: 123,456 with a tick of 500 leaves 456, giving 123,000.
         nQty = dValue Mod nUnit ''버림부분을 구함
-        noverQty = nUnit - nQty ''증가분을 구함
         dValue = dValue - nQty
 
 
-        strValue = Format(CDec(dValue), "#,##0")
-        TextBox6.Text = strValue
-        If nUnit <= 500 Then
-            Label19.Text = nUnit
-        Else
-            Label19.Text = nUnit
-        End If
+        TextBox6.Text = Format(CDec(dValue), "#,##0")
+        Label19.Text = nUnit
         Button7.ForeColor = Color.Crimson
         시장구분 = "코스피"
 
