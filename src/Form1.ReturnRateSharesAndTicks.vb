@@ -379,64 +379,64 @@ Partial Public Class Form1
         strControlName = TextBox_Value.Name
     End Sub
 
-    Private Sub TextBox50_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox50.LostFocus
+    Private Sub TextBox50_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox50.LostFocus
         ' Records the paired label's name rather than this box's own.
         strControlName = Label90.Name
     End Sub
 
-    Private Sub TextBox51_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox51.LostFocus
+    Private Sub TextBox51_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox51.LostFocus
         strControlName = Label91.Name
     End Sub
 
-    Private Sub TextBox52_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox52.LostFocus
+    Private Sub TextBox52_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox52.LostFocus
         strControlName = Label92.Name
     End Sub
 
-    Private Sub TextBox53_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox53.LostFocus
+    Private Sub TextBox53_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox53.LostFocus
         strControlName = Label93.Name
     End Sub
 
-    Private Sub TextBox54_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox54.LostFocus
+    Private Sub TextBox54_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox54.LostFocus
         strControlName = Label94.Name
     End Sub
 
-    Private Sub TextBox55_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox55.LostFocus
+    Private Sub TextBox55_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox55.LostFocus
         strControlName = Label95.Name
     End Sub
 
-    Private Sub TextBox56_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox56.LostFocus
+    Private Sub TextBox56_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox56.LostFocus
         strControlName = Label96.Name
     End Sub
 
-    Private Sub TextBox57_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox57.LostFocus
+    Private Sub TextBox57_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox57.LostFocus
         strControlName = Label97.Name
     End Sub
 
-    Private Sub TextBox58_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox58.LostFocus
+    Private Sub TextBox58_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox58.LostFocus
         strControlName = Label98.Name
     End Sub
 
-    Private Sub TextBox59_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox59.LostFocus
+    Private Sub TextBox59_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox59.LostFocus
         strControlName = Label99.Name
     End Sub
 
-    Private Sub TextBox60_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox60.LostFocus
+    Private Sub TextBox60_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox60.LostFocus
         strControlName = Label100.Name
     End Sub
 
-    Private Sub TextBox61_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox61.LostFocus
+    Private Sub TextBox61_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox61.LostFocus
         strControlName = Label101.Name
     End Sub
 
-    Private Sub TextBox62_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox62.LostFocus
+    Private Sub TextBox62_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox62.LostFocus
         strControlName = Label102.Name
     End Sub
 
-    Private Sub TextBox63_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox63.LostFocus
+    Private Sub TextBox63_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox63.LostFocus
         strControlName = Label103.Name
     End Sub
 
-    Private Sub TextBox64_Value_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox64.LostFocus
+    Private Sub TextBox64_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox64.LostFocus
         strControlName = Label104.Name
     End Sub
 

@@ -250,7 +250,7 @@ Partial Public Class Form1
     ''' This runs on changes to Label30, TextBox29, TextBox28 or TextBox37. It recomputes the
     ''' average price, fee, tax, profit and percentage from all of them.
     ''' </summary>
-    Private Sub Label29_TextChanged(sender As Object, e As EventArgs) Handles Label30.TextChanged, TextBox29.TextChanged, TextBox28.TextChanged, TextBox37.TextChanged
+    Private Sub Label30_TextChanged(sender As Object, e As EventArgs) Handles Label30.TextChanged, TextBox29.TextChanged, TextBox28.TextChanged, TextBox37.TextChanged
         Dim 물량, 매입단가, 매입금액, 목표단가, 목표금액 As Double
         Dim 총이익손실, 손익 As Double
         Dim 매입단가1, 매입단가2, 단가차이 As Double
@@ -358,7 +358,7 @@ Partial Public Class Form1
             매입단가 = 0
         End If
         ' The average is only written when the quantity is above 0. TextBox29 also raises
-        ' Label29_TextChanged, which writes TextBox28 as well.
+        ' Label30_TextChanged, which writes TextBox28 as well.
         If 물량 > 0 Then
             매입단가 = 매입단가 / 물량
             TextBox28.Text = Format(매입단가, "#,##0.#")
