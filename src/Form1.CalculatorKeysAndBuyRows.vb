@@ -45,7 +45,7 @@ Partial Public Class Form1
             If b사칙 = False Then
                 ' Commas are stripped because Val stops at the first comma, so "1,234" would read
                 ' as 1.
-                dFirst = Val(TextBox_Value.Text.ToString().Replace(",", ""))    ' 콤마 제거 후 val
+                dFirst = Val(TextBox_Value.Text.Replace(",", ""))    ' 콤마 제거 후 val
                 ' The first operand is kept only as this formatted text and re-read on Enter, so
                 ' it carries at most four decimals: 2.123456 becomes "2.1235".
                 Label20.Text = Format(dFirst, "#,##0.####")
@@ -88,11 +88,11 @@ Partial Public Class Form1
             ' Enter does nothing until a first operand, an operator and a second entry all exist.
             If Label20.Text = "" Or Label21.Text = "" Or TextBox_Value.Text = "" Then Exit Sub
             ' The % and & characters are removed before the second operand is parsed.
-            strParse = TextBox_Value.Text.ToString().Replace("%", "")
+            strParse = TextBox_Value.Text.Replace("%", "")
             strParse = strParse.Replace("&", "")
             num2 = Val(strParse.Replace(",", ""))
             Label22.Text = Format(num2, "#,##0.####")
-            num1 = Val(Label20.Text.ToString().Replace(",", ""))
+            num1 = Val(Label20.Text.Replace(",", ""))
             op = Label21.Text
 
             Select Case op
@@ -206,7 +206,7 @@ Partial Public Class Form1
 
             If ctlControl IsNot Nothing Then
                 If ctlControl.Text <> "" And Val(ctlControl.Text) <> 0 Then
-                    dMem = Val(ctlControl.Text.ToString().Replace(",", ""))
+                    dMem = Val(ctlControl.Text.Replace(",", ""))
                     Me.Text = Format(dMem, "#,##0.####")
                     TextBox6.Select()
                 Else
@@ -218,16 +218,15 @@ Partial Public Class Form1
 
         If e.KeyCode = Keys.F6 Then 'paste data
 
-            Dim strData As String = dMem.ToString().Replace(",", "")
             Dim ctlControl As Control
 
             ctlControl = ActiveControl
 
             ' F6 pastes the memory only into a focused control whose name starts with "Text", and
             ' only while the memory is nonzero. Otherwise focus goes to TextBox6.
-            If ctlControl IsNot Nothing And ctlControl.Name.Substring(0, 4) = "Text" And Val(dMem) <> 0 Then
+            If ctlControl IsNot Nothing And ctlControl.Name.Substring(0, 4) = "Text" And dMem <> 0 Then
                 ' The value is written without thousands separators.
-                ctlControl.Text = Val(dMem)
+                ctlControl.Text = dMem
                 ctlControl.Select()
             Else
                 TextBox6.Select()
@@ -320,7 +319,7 @@ Partial Public Class Form1
         Dim ctlControl As Control = FindControl(Me, strControlName)
         If ctlControl IsNot Nothing Then
             If ctlControl.Text <> "" And Val(ctlControl.Text) <> 0 Then
-                dMem = Val(ctlControl.Text.ToString().Replace(",", ""))
+                dMem = Val(ctlControl.Text.Replace(",", ""))
                 Me.Text = Format(dMem, "#,##0.####")
                 TextBox6.Select()
             Else
@@ -330,10 +329,9 @@ Partial Public Class Form1
     End Sub
     ''--------------------- Button14 click : 컨트롤에 숫자 삽입 -------------------------------------- 
     Private Sub Button14_Click(sender As Object, e As System.EventArgs) Handles Button14.Click
-        Dim strData As String = dMem.ToString().Replace(",", "")
         Dim ctlControl As Control = FindControl(Me, strControlName)
-        If ctlControl IsNot Nothing And strControlName.Substring(0, 4) = "Text" And Val(dMem) <> 0 Then
-            ctlControl.Text = Val(dMem)
+        If ctlControl IsNot Nothing And strControlName.Substring(0, 4) = "Text" And dMem <> 0 Then
+            ctlControl.Text = dMem
             ctlControl.Select()
         Else
             TextBox6.Select()
