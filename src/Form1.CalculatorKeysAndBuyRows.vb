@@ -362,176 +362,176 @@ Partial Public Class Form1
     ''' their own row.
     ''' </summary>
     Private Sub TextBox10_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox10.TextChanged
-        Dim L, m, t As Double
+        Dim dAmount, dPrice, dQty As Double
 
         ' Any non-numeric text other than an empty box becomes 0, and this raises TextChanged
         ' again with "0". An emptied box stays empty, so the next digit typed is not put before
         ' a 0.
         If Not IsNumeric(TextBox10.Text) And Not TextBox10.Text = "" Then TextBox10.Text = 0
-        If Not TextBox9.Text = "" Then m = TextBox9.Text Else m = 0
+        If Not TextBox9.Text = "" Then dPrice = TextBox9.Text Else dPrice = 0
         ' A row's second value counts only when its first box is neither empty nor "0". Example:
         ' 10 and 5000 give an amount of "50,000".
-        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then t = TextBox10.Text Else t = 0
+        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then dQty = TextBox10.Text Else dQty = 0
 
-        L = m * t
+        dAmount = dPrice * dQty
         ' "#,###" rounds to whole numbers and renders 0 as an empty string, so a zero amount
         ' leaves the label blank. Example: 1234.6 gives "1,235".
-        Label34.Text = Format(L, "#,###")
+        Label34.Text = Format(dAmount, "#,###")
 
-        Dim a, f, h As Double
-        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then a = TextBox12.Text Else a = 0
-        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then f = TextBox14.Text Else f = 0
+        Dim dOtherQty1, dOtherQty2, dTotalQty As Double
+        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then dOtherQty1 = TextBox12.Text Else dOtherQty1 = 0
+        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then dOtherQty2 = TextBox14.Text Else dOtherQty2 = 0
 
         ' TextBox38 counts each row's second value only when that row's first box is neither empty
         ' nor "0". Example: 5000 and 3000 give "8,000".
         If Not TextBox9.Text = "" Then
-            L = t + a + f
-            TextBox38.Text = Format(L, "#,###")
+            dTotalQty = dQty + dOtherQty1 + dOtherQty2
+            TextBox38.Text = Format(dTotalQty, "#,###")
         End If
 
 
     End Sub
 
     Private Sub TextBox12_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox12.TextChanged
-        Dim L, m, t As Double
+        Dim dAmount, dPrice, dQty As Double
 
         If Not IsNumeric(TextBox12.Text) And Not TextBox12.Text = "" Then TextBox12.Text = 0
-        If Not TextBox11.Text = "" Then m = TextBox11.Text Else m = 0
-        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then t = TextBox12.Text Else t = 0
+        If Not TextBox11.Text = "" Then dPrice = TextBox11.Text Else dPrice = 0
+        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then dQty = TextBox12.Text Else dQty = 0
 
-        L = m * t
-        Label35.Text = Format(L, "#,###")
+        dAmount = dPrice * dQty
+        Label35.Text = Format(dAmount, "#,###")
 
-        Dim a, f, h As Double
-        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then a = TextBox10.Text Else a = 0
-        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then f = TextBox14.Text Else f = 0
+        Dim dOtherQty1, dOtherQty2, dTotalQty As Double
+        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then dOtherQty1 = TextBox10.Text Else dOtherQty1 = 0
+        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then dOtherQty2 = TextBox14.Text Else dOtherQty2 = 0
 
         If Not TextBox11.Text = "" Then
-            L = a + t + f
-            TextBox38.Text = Format(L, "#,###")
+            dTotalQty = dOtherQty1 + dQty + dOtherQty2
+            TextBox38.Text = Format(dTotalQty, "#,###")
         End If
 
 
     End Sub
 
     Private Sub TextBox14_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox14.TextChanged
-        Dim L, m, t As Double
+        Dim dAmount, dPrice, dQty As Double
 
         If Not IsNumeric(TextBox14.Text) And Not TextBox14.Text = "" Then TextBox14.Text = 0
-        If Not TextBox13.Text = "" Then m = TextBox13.Text Else m = 0
-        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then t = TextBox14.Text Else t = 0
+        If Not TextBox13.Text = "" Then dPrice = TextBox13.Text Else dPrice = 0
+        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then dQty = TextBox14.Text Else dQty = 0
 
-        L = m * t
-        Label36.Text = Format(L, "#,###")
+        dAmount = dPrice * dQty
+        Label36.Text = Format(dAmount, "#,###")
 
-        Dim a, f, h As Double
-        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then a = TextBox10.Text Else a = 0
-        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then f = TextBox12.Text Else f = 0
+        Dim dOtherQty1, dOtherQty2, dTotalQty As Double
+        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then dOtherQty1 = TextBox10.Text Else dOtherQty1 = 0
+        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then dOtherQty2 = TextBox12.Text Else dOtherQty2 = 0
 
         If Not TextBox13.Text = "" Then
-            L = a + f + t
-            TextBox38.Text = Format(L, "#,###")
+            dTotalQty = dOtherQty1 + dOtherQty2 + dQty
+            TextBox38.Text = Format(dTotalQty, "#,###")
         End If
 
 
     End Sub
 
     Private Sub TextBox9_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox9.TextChanged
-        Dim L, m, t As Double
+        Dim dAmount, dPrice, dQty As Double
 
         If Not IsNumeric(TextBox9.Text) And Not TextBox9.Text = "" Then TextBox9.Text = 0
-        If Not TextBox9.Text = "" Then m = TextBox9.Text Else m = 0
-        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then t = TextBox10.Text Else t = 0
+        If Not TextBox9.Text = "" Then dPrice = TextBox9.Text Else dPrice = 0
+        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then dQty = TextBox10.Text Else dQty = 0
 
-        L = m * t
-        Label34.Text = Format(L, "#,###")
+        dAmount = dPrice * dQty
+        Label34.Text = Format(dAmount, "#,###")
 
-        Dim a, f, h As Double
-        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then a = TextBox12.Text Else a = 0
-        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then f = TextBox14.Text Else f = 0
+        Dim dOtherQty1, dOtherQty2, dTotalQty As Double
+        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then dOtherQty1 = TextBox12.Text Else dOtherQty1 = 0
+        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then dOtherQty2 = TextBox14.Text Else dOtherQty2 = 0
 
         If Not TextBox10.Text = "" Then
-            L = t + a + f
-            TextBox38.Text = Format(L, "#,###")
+            dTotalQty = dQty + dOtherQty1 + dOtherQty2
+            TextBox38.Text = Format(dTotalQty, "#,###")
         End If
 
     End Sub
 
     Private Sub TextBox11_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox11.TextChanged
-        Dim L, m, t As Double
+        Dim dAmount, dPrice, dQty As Double
 
         If Not IsNumeric(TextBox11.Text) And Not TextBox11.Text = "" Then TextBox11.Text = 0
-        If Not TextBox11.Text = "" Then m = TextBox11.Text Else m = 0
-        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then t = TextBox12.Text Else t = 0
+        If Not TextBox11.Text = "" Then dPrice = TextBox11.Text Else dPrice = 0
+        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then dQty = TextBox12.Text Else dQty = 0
 
-        L = m * t
-        Label35.Text = Format(L, "#,###")
+        dAmount = dPrice * dQty
+        Label35.Text = Format(dAmount, "#,###")
 
-        Dim a, f, h As Double
-        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then a = TextBox10.Text Else a = 0
-        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then f = TextBox14.Text Else f = 0
+        Dim dOtherQty1, dOtherQty2, dTotalQty As Double
+        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then dOtherQty1 = TextBox10.Text Else dOtherQty1 = 0
+        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then dOtherQty2 = TextBox14.Text Else dOtherQty2 = 0
 
         If Not TextBox12.Text = "" Then
-            L = a + t + f
-            TextBox38.Text = Format(L, "#,###")
+            dTotalQty = dOtherQty1 + dQty + dOtherQty2
+            TextBox38.Text = Format(dTotalQty, "#,###")
         End If
 
     End Sub
 
     Private Sub TextBox13_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox13.TextChanged
-        Dim L, m, t As Double
+        Dim dAmount, dPrice, dQty As Double
 
         If Not IsNumeric(TextBox13.Text) And Not TextBox13.Text = "" Then TextBox13.Text = 0
-        If Not TextBox13.Text = "" Then m = TextBox13.Text Else m = 0
-        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then t = TextBox14.Text Else t = 0
+        If Not TextBox13.Text = "" Then dPrice = TextBox13.Text Else dPrice = 0
+        If Not TextBox14.Text = "" And Not TextBox13.Text = "" And Not TextBox13.Text = "0" Then dQty = TextBox14.Text Else dQty = 0
 
-        L = m * t
-        Label36.Text = Format(L, "#,###")
+        dAmount = dPrice * dQty
+        Label36.Text = Format(dAmount, "#,###")
 
-        Dim a, f, h As Double
-        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then a = TextBox10.Text Else a = 0
-        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then f = TextBox12.Text Else f = 0
+        Dim dOtherQty1, dOtherQty2, dTotalQty As Double
+        If Not TextBox10.Text = "" And Not TextBox9.Text = "" And Not TextBox9.Text = "0" Then dOtherQty1 = TextBox10.Text Else dOtherQty1 = 0
+        If Not TextBox12.Text = "" And Not TextBox11.Text = "" And Not TextBox11.Text = "0" Then dOtherQty2 = TextBox12.Text Else dOtherQty2 = 0
 
         If Not TextBox14.Text = "" Then
-            L = a + f + t
-            TextBox38.Text = Format(L, "#,###")
+            dTotalQty = dOtherQty1 + dOtherQty2 + dQty
+            TextBox38.Text = Format(dTotalQty, "#,###")
         End If
 
     End Sub
 
     Private Sub Label34_TextChanged(sender As Object, e As System.EventArgs) Handles Label34.TextChanged
-        Dim L, m, t, h As Double
+        Dim dTotalAmount, dAmount1, dAmount2, dAmount3 As Double
 
         ' A blank amount label counts as 0.
-        If Label34.Text <> "" Then m = Label34.Text Else m = 0
-        If Label36.Text <> "" Then h = Label36.Text Else h = 0
-        If Label35.Text <> "" Then t = Label35.Text Else t = 0
+        If Label34.Text <> "" Then dAmount1 = Label34.Text Else dAmount1 = 0
+        If Label36.Text <> "" Then dAmount3 = Label36.Text Else dAmount3 = 0
+        If Label35.Text <> "" Then dAmount2 = Label35.Text Else dAmount2 = 0
 
         ' Label39 is the sum of the three row amounts, and a change to any amount label recomputes
         ' it.
-        L = m + t + h
-        Label39.Text = Format(L, "#,###")
+        dTotalAmount = dAmount1 + dAmount2 + dAmount3
+        Label39.Text = Format(dTotalAmount, "#,###")
     End Sub
 
     Private Sub Label35_TextChanged(sender As Object, e As System.EventArgs) Handles Label35.TextChanged
-        Dim L, m, t, h As Double
+        Dim dTotalAmount, dAmount1, dAmount2, dAmount3 As Double
 
-        If Label34.Text <> "" Then m = Label34.Text Else m = 0
-        If Label36.Text <> "" Then h = Label36.Text Else h = 0
-        If Label35.Text <> "" Then t = Label35.Text Else t = 0
+        If Label34.Text <> "" Then dAmount1 = Label34.Text Else dAmount1 = 0
+        If Label36.Text <> "" Then dAmount3 = Label36.Text Else dAmount3 = 0
+        If Label35.Text <> "" Then dAmount2 = Label35.Text Else dAmount2 = 0
 
-        L = m + t + h
-        Label39.Text = Format(L, "#,###")
+        dTotalAmount = dAmount1 + dAmount2 + dAmount3
+        Label39.Text = Format(dTotalAmount, "#,###")
     End Sub
 
     Private Sub Label36_TextChanged(sender As Object, e As System.EventArgs) Handles Label36.TextChanged
-        Dim L, m, t, h As Double
+        Dim dTotalAmount, dAmount1, dAmount2, dAmount3 As Double
 
-        If Label34.Text <> "" Then m = Label34.Text Else m = 0
-        If Label36.Text <> "" Then h = Label36.Text Else h = 0
-        If Label35.Text <> "" Then t = Label35.Text Else t = 0
+        If Label34.Text <> "" Then dAmount1 = Label34.Text Else dAmount1 = 0
+        If Label36.Text <> "" Then dAmount3 = Label36.Text Else dAmount3 = 0
+        If Label35.Text <> "" Then dAmount2 = Label35.Text Else dAmount2 = 0
 
-        L = m + t + h
-        Label39.Text = Format(L, "#,###")
+        dTotalAmount = dAmount1 + dAmount2 + dAmount3
+        Label39.Text = Format(dTotalAmount, "#,###")
     End Sub
 End Class
