@@ -1,9 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Global Variable Part"
-#End Region
-
     ''' <summary>
     ''' Recomputes the average whenever the total amount in Label39 changes. TextBox38_TextChanged
     ''' does the same when the quantity changes, so either input keeps TextBox37 current.
@@ -11,12 +8,12 @@ Partial Public Class Form1
     Private Sub Label39_TextChanged(sender As Object, e As EventArgs) Handles Label39.TextChanged
         ' The literal label text in TextBox38 is treated as zero quantity, because CDbl cannot
         ' parse it.
-        Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
+        Dim dblTotalQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
         Dim dblAVGPrice As Double = If(Label39.Text <> "", CDbl(Label39.Text), 0)
         ' With zero or blank quantity the division is skipped and TextBox37 keeps its previous
         ' average.
-        If intQTY > 0 Then
-            dblAVGPrice = dblAVGPrice / intQTY
+        If dblTotalQTY > 0 Then
+            dblAVGPrice = dblAVGPrice / dblTotalQTY
             ' Average is Label39 ÷ TextBox38, e.g. 100,000 ÷ 3 → "33,333.3". "#,##0.#" keeps at
             ' most one decimal and still shows a leading "0" for values under one.
             TextBox37.Text = Format(dblAVGPrice, "#,##0.#")
@@ -27,10 +24,10 @@ Partial Public Class Form1
         ' Returning early on the literal label text keeps CDbl from being called on it, the same
         ' rule as in Label39_TextChanged.
         If TextBox38.Text = "총수량" Then Exit Sub
-        Dim intQTY As Double = If(TextBox38.Text <> "", CDbl(TextBox38.Text), 0)
+        Dim dblTotalQTY As Double = If(TextBox38.Text <> "", CDbl(TextBox38.Text), 0)
         Dim dblAVGPrice As Double = If(Label39.Text <> "", CDbl(Label39.Text), 0)
-        If intQTY > 0 Then
-            dblAVGPrice = dblAVGPrice / intQTY
+        If dblTotalQTY > 0 Then
+            dblAVGPrice = dblAVGPrice / dblTotalQTY
             TextBox37.Text = Format(dblAVGPrice, "#,##0.#")
         End If
     End Sub
@@ -272,24 +269,23 @@ Partial Public Class Form1
         ' A non-numeric entry is wiped to empty text before any CDbl call. The assignment raises
         ' this handler again, with empty text.
         If Not IsNumeric(TextBox16.Text) Then TextBox16.Text = ""
-        Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
-        Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
+        Dim dblAmt, dblSellPrice As Double
         ' A row's second field counts only while its first field is non-empty and not the literal
         ' text "0". Otherwise that row adds nothing to the total quantity in TextBox29.
-        Dim dblSellN1 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)
-        Dim dblSellN2 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
-        Dim dblSellN3 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
-        Dim dblSellN4 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
-        Dim dblTotalSellNQTY As Double = dblSellN1 + dblSellN2 + dblSellN3 + dblSellN4
-        dblBuyN = If(TextBox15.Text <> "", CDbl(TextBox15.Text), 0)
-        dblTotalQTY = dblBuyN * dblSellN1
+        Dim dblSellN0 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)
+        Dim dblSellN1 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
+        Dim dblSellN2 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
+        Dim dblSellN3 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
+        Dim dblTotalSellNQTY As Double = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
+        dblSellPrice = If(TextBox15.Text <> "", CDbl(TextBox15.Text), 0)
+        dblAmt = dblSellPrice * dblSellN0
         ' Row amount is TextBox15 × TextBox16, e.g. 12,500 × 8 → "100,000". "#,###" shows no
         ' decimals and shows a zero result as empty text.
-        Label40.Text = Format(dblTotalQTY, "#,###")
+        Label40.Text = Format(dblAmt, "#,###")
         ' TextBox29 is the sum of the four rows' second fields. It is refreshed only while this
         ' row's first field is non-empty; otherwise it keeps its last value.
         If TextBox15.Text <> "" Then
-            dblTotalSellNQTY = dblSellN1 + dblSellN2 + dblSellN3 + dblSellN4
+            dblTotalSellNQTY = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
             TextBox29.Text = Format(dblTotalSellNQTY, "#,###")
         End If
     End Sub
@@ -300,18 +296,17 @@ Partial Public Class Form1
         ' totals are computed twice. An emptied box stays empty, so the next digit typed is not
         ' put before a 0.
         If Not IsNumeric(TextBox18.Text) And TextBox18.Text <> "" Then TextBox18.Text = 0
-        Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
-        Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
+        Dim dblAmt, dblSellPrice As Double
         Dim dblSellN1 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
         Dim dblSellN0 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)
         Dim dblSellN2 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
         Dim dblSellN3 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
         Dim dblTotalSellNQTY As Double = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
-        dblBuyN = If(TextBox17.Text <> "", CDbl(TextBox17.Text), 0)
+        dblSellPrice = If(TextBox17.Text <> "", CDbl(TextBox17.Text), 0)
         ' Row two is TextBox17 × TextBox18 into Label41. Each second-field handler writes only its
         ' own row's label: Label40 to Label43 for rows one to four.
-        dblTotalQTY = dblBuyN * dblSellN1
-        Label41.Text = Format(dblTotalQTY, "#,###")
+        dblAmt = dblSellPrice * dblSellN1
+        Label41.Text = Format(dblAmt, "#,###")
         If TextBox17.Text <> "" Then
             dblTotalSellNQTY = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
             TextBox29.Text = Format(dblTotalSellNQTY, "#,###")
@@ -320,16 +315,15 @@ Partial Public Class Form1
 
     Private Sub TextBox20_TextChanged(sender As Object, e As EventArgs) Handles TextBox20.TextChanged
         If Not IsNumeric(TextBox20.Text) And TextBox20.Text <> "" Then TextBox20.Text = 0
-        Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
-        Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
+        Dim dblAmt, dblSellPrice As Double
         Dim dblSellN2 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
         Dim dblSellN1 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
         Dim dblSellN0 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)
         Dim dblSellN3 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
         Dim dblTotalSellNQTY As Double = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
-        dblBuyN = If(TextBox19.Text <> "", CDbl(TextBox19.Text), 0)
-        dblTotalQTY = dblBuyN * dblSellN2
-        Label42.Text = Format(dblTotalQTY, "#,###")
+        dblSellPrice = If(TextBox19.Text <> "", CDbl(TextBox19.Text), 0)
+        dblAmt = dblSellPrice * dblSellN2
+        Label42.Text = Format(dblAmt, "#,###")
         If TextBox19.Text <> "" Then
             dblTotalSellNQTY = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
             TextBox29.Text = Format(dblTotalSellNQTY, "#,###")
@@ -338,16 +332,15 @@ Partial Public Class Form1
 
     Private Sub TextBox22_TextChanged(sender As Object, e As EventArgs) Handles TextBox22.TextChanged
         If Not IsNumeric(TextBox22.Text) And TextBox22.Text <> "" Then TextBox22.Text = 0
-        Dim intQTY As Double = If(TextBox38.Text <> "" And TextBox38.Text <> "총수량", CDbl(TextBox38.Text), 0)
-        Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
+        Dim dblAmt, dblSellPrice As Double
         Dim dblSellN3 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
         Dim dblSellN1 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
         Dim dblSellN0 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)
         Dim dblSellN2 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
         Dim dblTotalSellNQTY As Double = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
-        dblBuyN = If(TextBox21.Text <> "", CDbl(TextBox21.Text), 0)
-        dblTotalQTY = dblBuyN * dblSellN3
-        Label43.Text = Format(dblTotalQTY, "#,###")
+        dblSellPrice = If(TextBox21.Text <> "", CDbl(TextBox21.Text), 0)
+        dblAmt = dblSellPrice * dblSellN3
+        Label43.Text = Format(dblAmt, "#,###")
         If TextBox21.Text <> "" Then
             dblTotalSellNQTY = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
             TextBox29.Text = Format(dblTotalSellNQTY, "#,###")
@@ -361,19 +354,19 @@ Partial Public Class Form1
         ' Non-numeric text other than an empty box becomes "0", which re-raises this handler. The
         ' nested run computes Label40 first, then this call repeats it.
         If Not IsNumeric(TextBox15.Text) And TextBox15.Text <> "" Then TextBox15.Text = 0
-        Dim dblTotalAmt, dblTotalQTY, dblBuyN As Double
-        dblBuyN = If(TextBox15.Text <> "", CDbl(TextBox15.Text), 0)
+        Dim dblAmt, dblTotalSellNQTY, dblSellPrice As Double
+        dblSellPrice = If(TextBox15.Text <> "", CDbl(TextBox15.Text), 0)
         Dim dblSellN0 As Double = If(TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0", CDbl(TextBox16.Text), 0)
-        dblTotalAmt = dblBuyN * dblSellN0
-        Label40.Text = Format(dblTotalAmt, "#,###")
+        dblAmt = dblSellPrice * dblSellN0
+        Label40.Text = Format(dblAmt, "#,###")
         Dim dblSellN1 As Double = If(TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0", CDbl(TextBox18.Text), 0)
         Dim dblSellN2 As Double = If(TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0", CDbl(TextBox20.Text), 0)
         Dim dblSellN3 As Double = If(TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0", CDbl(TextBox22.Text), 0)
         ' This handler refreshes the total only when TextBox16 is non-empty, the mirror of the
         ' first-field check in the second-field handlers.
         If TextBox16.Text <> "" Then
-            dblTotalAmt = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
-            TextBox29.Text = Format(dblTotalAmt, "#,###")
+            dblTotalSellNQTY = dblSellN0 + dblSellN1 + dblSellN2 + dblSellN3
+            TextBox29.Text = Format(dblTotalSellNQTY, "#,###")
         End If
     End Sub
 
