@@ -8,135 +8,135 @@ Partial Public Class Form1
     Friend WithEvents TextBox4 As TextBox
 
     Private Sub TextBox17_TextChanged(sender As Object, e As EventArgs) Handles TextBox17.TextChanged
-        Dim 목표단가, 목표수량, 목표금액 As Double
-        Dim 매입단가, 매입수량, 매입금액 As Double
-        Dim 손익 As Double
+        Dim 매도수량2, 매도단가, 매도금액 As Double
+        Dim 매도수량1, 매도수량3, 매도수량4 As Double
+        Dim 매도총수량 As Double
         ' Setting the text inside its own TextChanged handler re-raises this handler. The second
         ' pass sees "0", which is numeric, so it stops there. An emptied box stays empty.
         If IsNumeric(TextBox17.Text) = False And TextBox17.Text <> "" Then
             TextBox17.Text = 0
         End If
         If TextBox17.Text <> "" Then
-            목표수량 = TextBox17.Text
+            매도단가 = TextBox17.Text
         Else
-            목표수량 = 0
+            매도단가 = 0
         End If
         ' Each row's quantity box is used only when its paired price box is non-empty and not "0".
         If TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0" Then
-            목표단가 = TextBox18.Text
+            매도수량2 = TextBox18.Text
         Else
-            목표단가 = 0
+            매도수량2 = 0
         End If
-        목표금액 = 목표수량 * 목표단가
+        매도금액 = 매도단가 * 매도수량2
         ' Format "#,###" renders 0 as an empty string. That is why every reader of these labels
         ' treats "" as 0.
-        Label41.Text = Format(목표금액, "#,###")
+        Label41.Text = Format(매도금액, "#,###")
         If TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0" Then
-            매입단가 = TextBox16.Text
+            매도수량1 = TextBox16.Text
         Else
-            매입단가 = 0
+            매도수량1 = 0
         End If
         If TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0" Then
-            매입수량 = TextBox20.Text
+            매도수량3 = TextBox20.Text
         Else
-            매입수량 = 0
+            매도수량3 = 0
         End If
         If TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0" Then
-            매입금액 = TextBox22.Text
+            매도수량4 = TextBox22.Text
         Else
-            매입금액 = 0
+            매도수량4 = 0
         End If
         ' TextBox29 gets the sum of the four row quantities. For example, 10 + 0 + 5 + 0 gives 15.
         ' It is only written while this row's quantity box is non-empty.
         If TextBox18.Text <> "" Then
-            목표수량 = 매입단가 + 목표단가 + 매입수량 + 매입금액
-            TextBox29.Text = Format(목표수량, "#,###")
+            매도총수량 = 매도수량1 + 매도수량2 + 매도수량3 + 매도수량4
+            TextBox29.Text = Format(매도총수량, "#,###")
         End If
 
     End Sub
     Private Sub TextBox19_TextChanged(sender As Object, e As EventArgs) Handles TextBox19.TextChanged
-        Dim 목표단가, 목표수량, 목표금액 As Double
-        Dim 매입단가, 매입수량, 매입금액 As Double
-        Dim 손익 As Double
+        Dim 매도수량2, 매도금액, 매도수량1 As Double
+        Dim 매도단가, 매도수량3, 매도수량4 As Double
+        Dim 매도총수량 As Double
         ' Non-numeric input other than an empty box is replaced by "0", which re-raises this
         ' handler.
         If IsNumeric(TextBox19.Text) = False And TextBox19.Text <> "" Then
             TextBox19.Text = 0
         End If
         If TextBox19.Text <> "" Then
-            매입단가 = TextBox19.Text
+            매도단가 = TextBox19.Text
         Else
-            매입단가 = 0
+            매도단가 = 0
         End If
         If TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0" Then
-            매입수량 = TextBox20.Text
+            매도수량3 = TextBox20.Text
         Else
-            매입수량 = 0
+            매도수량3 = 0
         End If
-        목표수량 = 매입단가 * 매입수량
+        매도금액 = 매도단가 * 매도수량3
         ' Row amount is price times quantity. For example, 10,000 × 5 = 50,000. An amount of 0
         ' displays as blank.
-        Label42.Text = Format(목표수량, "#,###")
+        Label42.Text = Format(매도금액, "#,###")
         If TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0" Then
-            매입단가 = TextBox16.Text
+            매도수량1 = TextBox16.Text
         Else
-            매입단가 = 0
+            매도수량1 = 0
         End If
         If TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0" Then
-            목표단가 = TextBox18.Text
+            매도수량2 = TextBox18.Text
         Else
-            목표단가 = 0
+            매도수량2 = 0
         End If
         If TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0" Then
-            매입금액 = TextBox22.Text
+            매도수량4 = TextBox22.Text
         Else
-            매입금액 = 0
+            매도수량4 = 0
         End If
         If TextBox20.Text <> "" Then
-            목표수량 = 매입단가 + 목표단가 + 매입수량 + 매입금액
-            TextBox29.Text = Format(목표수량, "#,###")
+            매도총수량 = 매도수량1 + 매도수량2 + 매도수량3 + 매도수량4
+            TextBox29.Text = Format(매도총수량, "#,###")
         End If
     End Sub
     Private Sub TextBox21_TextChanged(sender As Object, e As EventArgs) Handles TextBox21.TextChanged
-        Dim 목표단가, 목표수량, 목표금액 As Double
-        Dim 매입단가, 매입수량, 매입금액 As Double
-        Dim 손익 As Double
+        Dim 매도수량2, 매도수량4, 매도금액 As Double
+        Dim 매도수량1, 매도수량3, 매도단가 As Double
+        Dim 매도총수량 As Double
         ' Non-numeric input other than an empty box is replaced by "0", which re-raises this
         ' handler.
         If IsNumeric(TextBox21.Text) = False And TextBox21.Text <> "" Then
             TextBox21.Text = 0
         End If
         If TextBox21.Text <> "" Then
-            매입금액 = TextBox21.Text
+            매도단가 = TextBox21.Text
         Else
-            매입금액 = 0
+            매도단가 = 0
         End If
         If TextBox22.Text <> "" And TextBox21.Text <> "" And TextBox21.Text <> "0" Then
-            목표수량 = TextBox22.Text
+            매도수량4 = TextBox22.Text
         Else
-            목표수량 = 0
+            매도수량4 = 0
         End If
-        목표금액 = 매입금액 * 목표수량
+        매도금액 = 매도단가 * 매도수량4
         ' Row amount is price times quantity. Label43 change then updates the Label30 total.
-        Label43.Text = Format(목표금액, "#,###")
+        Label43.Text = Format(매도금액, "#,###")
         If TextBox16.Text <> "" And TextBox15.Text <> "" And TextBox15.Text <> "0" Then
-            매입단가 = TextBox16.Text
+            매도수량1 = TextBox16.Text
         Else
-            매입단가 = 0
+            매도수량1 = 0
         End If
         If TextBox18.Text <> "" And TextBox17.Text <> "" And TextBox17.Text <> "0" Then
-            목표단가 = TextBox18.Text
+            매도수량2 = TextBox18.Text
         Else
-            목표단가 = 0
+            매도수량2 = 0
         End If
         If TextBox20.Text <> "" And TextBox19.Text <> "" And TextBox19.Text <> "0" Then
-            매입수량 = TextBox20.Text
+            매도수량3 = TextBox20.Text
         Else
-            매입수량 = 0
+            매도수량3 = 0
         End If
         If TextBox22.Text <> "" Then
-            목표금액 = 매입단가 + 목표단가 + 매입수량 + 목표수량
-            TextBox29.Text = Format(목표금액, "#,###")
+            매도총수량 = 매도수량1 + 매도수량2 + 매도수량3 + 매도수량4
+            TextBox29.Text = Format(매도총수량, "#,###")
         End If
     End Sub
     ''' <summary>
@@ -144,190 +144,186 @@ Partial Public Class Form1
     ''' into Label30, so the total never depends on which row changed.
     ''' </summary>
     Private Sub Label40_TextChanged(sender As Object, e As EventArgs) Handles Label40.TextChanged
-        Dim 합계목표수량, 합계목표금액, 합계매입단가, 합계매입수량, 합계매입금액 As Double
+        Dim 매도총금액, 매도금액2, 매도금액1, 매도금액3, 매도금액4 As Double
         If Label40.Text <> "" Then
-            합계매입단가 = Label40.Text
+            매도금액1 = Label40.Text
         Else
-            합계매입단가 = 0
+            매도금액1 = 0
         End If
         If Label42.Text <> "" Then
-            합계매입수량 = Label42.Text
+            매도금액3 = Label42.Text
         Else
-            합계매입수량 = 0
+            매도금액3 = 0
         End If
         If Label41.Text <> "" Then
-            합계목표금액 = Label41.Text
+            매도금액2 = Label41.Text
         Else
-            합계목표금액 = 0
+            매도금액2 = 0
         End If
         If Label43.Text <> "" Then
-            합계매입금액 = Label43.Text
+            매도금액4 = Label43.Text
         Else
-            합계매입금액 = 0
+            매도금액4 = 0
         End If
-        합계목표수량 = 합계매입단가 + 합계목표금액 + 합계매입수량 + 합계매입금액
-        Label30.Text = Format(합계목표수량, "#,###")
+        매도총금액 = 매도금액1 + 매도금액2 + 매도금액3 + 매도금액4
+        Label30.Text = Format(매도총금액, "#,###")
     End Sub
 
     Private Sub Label41_TextChanged(sender As Object, e As EventArgs) Handles Label41.TextChanged
-        Dim 합계목표수량, 합계목표금액, 합계매입단가, 합계매입수량, 합계매입금액 As Double
+        Dim 매도총금액, 매도금액2, 매도금액1, 매도금액3, 매도금액4 As Double
         If Label40.Text <> "" Then
-            합계매입단가 = Label40.Text
+            매도금액1 = Label40.Text
         Else
-            합계매입단가 = 0
+            매도금액1 = 0
         End If
         If Label42.Text <> "" Then
-            합계매입수량 = Label42.Text
+            매도금액3 = Label42.Text
         Else
-            합계매입수량 = 0
+            매도금액3 = 0
         End If
         If Label41.Text <> "" Then
-            합계목표금액 = Label41.Text
+            매도금액2 = Label41.Text
         Else
-            합계목표금액 = 0
+            매도금액2 = 0
         End If
         If Label43.Text <> "" Then
-            합계매입금액 = Label43.Text
+            매도금액4 = Label43.Text
         Else
-            합계매입금액 = 0
+            매도금액4 = 0
         End If
-        합계목표수량 = 합계매입단가 + 합계목표금액 + 합계매입수량 + 합계매입금액
-        Label30.Text = Format(합계목표수량, "#,###")
+        매도총금액 = 매도금액1 + 매도금액2 + 매도금액3 + 매도금액4
+        Label30.Text = Format(매도총금액, "#,###")
     End Sub
 
     Private Sub Label42_TextChanged(sender As Object, e As EventArgs) Handles Label42.TextChanged
-        Dim 합계목표수량, 합계목표금액, 합계매입단가, 합계매입수량, 합계매입금액 As Double
+        Dim 매도총금액, 매도금액2, 매도금액1, 매도금액3, 매도금액4 As Double
         If Label40.Text <> "" Then
-            합계매입단가 = Label40.Text
+            매도금액1 = Label40.Text
         Else
-            합계매입단가 = 0
+            매도금액1 = 0
         End If
         If Label42.Text <> "" Then
-            합계매입수량 = Label42.Text
+            매도금액3 = Label42.Text
         Else
-            합계매입수량 = 0
+            매도금액3 = 0
         End If
         If Label41.Text <> "" Then
-            합계목표금액 = Label41.Text
+            매도금액2 = Label41.Text
         Else
-            합계목표금액 = 0
+            매도금액2 = 0
         End If
         If Label43.Text <> "" Then
-            합계매입금액 = Label43.Text
+            매도금액4 = Label43.Text
         Else
-            합계매입금액 = 0
+            매도금액4 = 0
         End If
-        합계목표수량 = 합계매입단가 + 합계목표금액 + 합계매입수량 + 합계매입금액
-        Label30.Text = Format(합계목표수량, "#,###")
+        매도총금액 = 매도금액1 + 매도금액2 + 매도금액3 + 매도금액4
+        Label30.Text = Format(매도총금액, "#,###")
     End Sub
 
     Private Sub Label43_TextChanged(sender As Object, e As EventArgs) Handles Label43.TextChanged
-        Dim 합계목표수량, 합계목표금액, 합계매입단가, 합계매입수량, 합계매입금액 As Double
+        Dim 매도총금액, 매도금액2, 매도금액1, 매도금액3, 매도금액4 As Double
         If Label40.Text <> "" Then
-            합계매입단가 = Label40.Text
+            매도금액1 = Label40.Text
         Else
-            합계매입단가 = 0
+            매도금액1 = 0
         End If
         If Label42.Text <> "" Then
-            합계매입수량 = Label42.Text
+            매도금액3 = Label42.Text
         Else
-            합계매입수량 = 0
+            매도금액3 = 0
         End If
         If Label41.Text <> "" Then
-            합계목표금액 = Label41.Text
+            매도금액2 = Label41.Text
         Else
-            합계목표금액 = 0
+            매도금액2 = 0
         End If
         If Label43.Text <> "" Then
-            합계매입금액 = Label43.Text
+            매도금액4 = Label43.Text
         Else
-            합계매입금액 = 0
+            매도금액4 = 0
         End If
-        합계목표수량 = 합계매입단가 + 합계목표금액 + 합계매입수량 + 합계매입금액
-        Label30.Text = Format(합계목표수량, "#,###")
+        매도총금액 = 매도금액1 + 매도금액2 + 매도금액3 + 매도금액4
+        Label30.Text = Format(매도총금액, "#,###")
     End Sub
     ''' <summary>
     ''' This runs on changes to Label30, TextBox29, TextBox28 or TextBox37. It recomputes the
     ''' average price, fee, tax, profit and percentage from all of them.
     ''' </summary>
     Private Sub Label30_TextChanged(sender As Object, e As EventArgs) Handles Label30.TextChanged, TextBox29.TextChanged, TextBox28.TextChanged, TextBox37.TextChanged
-        Dim 물량, 매입단가, 매입금액, 목표단가, 목표금액 As Double
-        Dim 총이익손실, 손익 As Double
-        Dim 매입단가1, 매입단가2, 단가차이 As Double
-        Dim 매입금액1, 매입금액2, 목표금액1, 목표금액2 As Double
-        Dim 매입총금액, 목표총금액 As Double
-        Dim 물량1 As Double = 0
-        Dim 매입단가3 As Double = 0
-        Dim 매입단가4 As Double = 0
-        Dim 매입단가5 As Double = 0
-        Dim 매입단가6 As Double = 0
-        Dim 매입금액3 As Double = 0
-        Dim 매입금액4 As Double = 0
-        Dim 매입금액5 As Double = 0
-        Dim 매입금액6 As Double = 0
+        Dim 매수평단가, 매도총금액, 매수총금액 As Double
+        Dim 손익률, 손익 As Double
+        Dim 매도평단가 As Double
+        Dim 매수수수료, 매도수수료, 세금 As Double
+        Dim 단가차이 As Double
+        Dim 매도총수량 As Double = 0
+        Dim 매도수량1 As Double = 0
+        Dim 매도수량2 As Double = 0
+        Dim 매도수량3 As Double = 0
+        Dim 매도수량4 As Double = 0
 
         ' TextBox16 counts toward the total quantity only while TextBox29 holds a number. The
         ' other three quantity boxes are counted whenever they are numeric.
         If TextBox29.Text <> "" And IsNumeric(TextBox29.Text) = True And TextBox16.Text <> "" And IsNumeric(TextBox16.Text) = True Then
-            매입단가3 = TextBox16.Text
+            매도수량1 = TextBox16.Text
         End If
         If TextBox18.Text <> "" And IsNumeric(TextBox18.Text) = True Then
-            매입단가4 = TextBox18.Text
+            매도수량2 = TextBox18.Text
         End If
 
         If TextBox20.Text <> "" And IsNumeric(TextBox20.Text) = True Then
-            매입단가5 = TextBox20.Text
+            매도수량3 = TextBox20.Text
         End If
         If TextBox22.Text <> "" And IsNumeric(TextBox22.Text) = True Then
-            매입단가6 = TextBox22.Text
+            매도수량4 = TextBox22.Text
         End If
-        물량1 = 매입단가3 + 매입단가4 + 매입단가5 + 매입단가6
+        매도총수량 = 매도수량1 + 매도수량2 + 매도수량3 + 매도수량4
         If Label30.Text <> "" Then
-            매입단가 = Label30.Text
+            매도총금액 = Label30.Text
         Else
-            매입단가 = 0
+            매도총금액 = 0
         End If
         If Label39.Text <> "" Then
-            목표단가 = Label39.Text
+            매수총금액 = Label39.Text
         Else
-            목표단가 = 0
+            매수총금액 = 0
         End If
         If TextBox37.Text <> "" And IsNumeric(TextBox37.Text) = True Then
-            물량 = TextBox37.Text
+            매수평단가 = TextBox37.Text
         Else
-            물량 = 0
+            매수평단가 = 0
         End If
 
         ' When the four quantities sum to 0 or less, nothing below runs, so TextBox28, the fee,
         ' tax and profit labels keep their previous values.
-        If 물량1 > 0 Then
-            단가차이 = 매입단가 / 물량1
+        If 매도총수량 > 0 Then
+            매도평단가 = 매도총금액 / 매도총수량
             ' Writing TextBox28 raises this same handler again, because TextBox28 is in its
             ' Handles list.
-            TextBox28.Text = Format(단가차이, "#,##0.#")
+            TextBox28.Text = Format(매도평단가, "#,##0.#")
             If TextBox24.Text <> "" And IsNumeric(TextBox24.Text) = True Then
                 ' The fee rate is a percentage applied to both Label39 and Label30. For example,
                 ' 0.015 on 1,000,000 gives 150.
                 Dim 수수료율 As Double = TextBox24.Text
-                매입금액1 = 목표단가 * (수수료율 / 100)
-                매입금액2 = 매입단가 * (수수료율 / 100)
+                매수수수료 = 매수총금액 * (수수료율 / 100)
+                매도수수료 = 매도총금액 * (수수료율 / 100)
             Else
-                매입금액1 = 0
-                매입금액2 = 0
+                매수수수료 = 0
+                매도수수료 = 0
             End If
             If TextBox25.Text <> "" And IsNumeric(TextBox25.Text) = True Then
                 ' The tax rate is a percentage applied to Label30 only. For example, 0.2 on
                 ' 1,000,000 gives 2,000.
                 Dim 세율 As Double = TextBox25.Text
-                목표금액1 = 매입단가 * (세율 / 100)
+                세금 = 매도총금액 * (세율 / 100)
             Else
-                목표금액1 = 0
+                세금 = 0
             End If
-            Label49.Text = Format(매입금액1 + 매입금액2, "#,##0")
-            Label47.Text = Format(목표금액1, "#,##0")
-            목표총금액 = 단가차이 - 물량
-            손익 = 목표총금액 * 물량1 - (매입금액1 + 매입금액2 + 목표금액1)
-            If 물량 <> 0 Then 총이익손실 = (손익 / (물량 * 물량1)) * 100
+            Label49.Text = Format(매수수수료 + 매도수수료, "#,##0")
+            Label47.Text = Format(세금, "#,##0")
+            단가차이 = 매도평단가 - 매수평단가
+            손익 = 단가차이 * 매도총수량 - (매수수수료 + 매도수수료 + 세금)
+            If 매수평단가 <> 0 Then 손익률 = (손익 / (매수평단가 * 매도총수량)) * 100
 
             ' Only a negative result is shown in blue. Zero takes the same colour as a profit.
             If 손익 < 0 Then
@@ -338,33 +334,29 @@ Partial Public Class Form1
                 Label31.ForeColor = Color.Crimson
             End If
             Label26.Text = Format(손익, "#,##0")
-            Label31.Text = Format(총이익손실, "#0.00") + "%"
+            Label31.Text = Format(손익률, "#0.00") + "%"
 
         End If
     End Sub
     Private Sub TextBox29_TextChanged(sender As Object, e As EventArgs) Handles TextBox29.TextChanged
-        Dim 물량, 매입단가, 매입금액, 목표단가, 목표금액 As Double
-        Dim 단가차이, 총이익손실, 손익 As Double
-        Dim 물량1 As Double
+        Dim 매도총수량, 매도총금액 As Double
+        Dim 매도평단가 As Double
         ' A TextBox38 value of "총수량" is treated the same as empty.
         If TextBox29.Text <> "" And TextBox38.Text <> "총수량" Then
-            물량 = TextBox29.Text
+            매도총수량 = TextBox29.Text
         Else
-            물량 = 0
+            매도총수량 = 0
         End If
         If Label30.Text <> "" Then
-            매입단가 = Label30.Text
+            매도총금액 = Label30.Text
         Else
-            매입단가 = 0
+            매도총금액 = 0
         End If
         ' The average is only written when the quantity is above 0. TextBox29 also raises
         ' Label30_TextChanged, which writes TextBox28 as well.
-        If 물량 > 0 Then
-            매입단가 = 매입단가 / 물량
-            TextBox28.Text = Format(매입단가, "#,##0.#")
-        End If
-        If TextBox38.Text <> "" And TextBox38.Text <> "총수량" Then
-            물량1 = TextBox38.Text
+        If 매도총수량 > 0 Then
+            매도평단가 = 매도총금액 / 매도총수량
+            TextBox28.Text = Format(매도평단가, "#,##0.#")
         End If
     End Sub
     ''' <summary>
