@@ -207,8 +207,8 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
-        Dim c급액 As Double
-        Dim c비중 As Double
+        Dim c단가 As Double
+        Dim c금액 As Double
         Dim c단위 As Double
         Dim c수량 As Double
 
@@ -229,7 +229,7 @@ Partial Public Class Form1
         End If
 
         If TextBox7.Text <> "" And IsNumeric(TextBox7.Text) = True Then
-            c급액 = CDbl(TextBox7.Text)
+            c단가 = CDbl(TextBox7.Text)
         End If
 
         If TextBox8.Text <> "" And IsNumeric(TextBox8.Text) = True Then
@@ -246,20 +246,20 @@ Partial Public Class Form1
                 c단위 = 100000000
             End If
 
-            c비중 = CDbl(TextBox8.Text) * c단위
+            c금액 = CDbl(TextBox8.Text) * c단위
         End If
 
         ' The number of shares the amount buys, dropping any fraction. For example, 3 in units of
         ' 1,000,000 at 12,300 is 3,000,000 / 12,300 = 243.9, shown as 243. Under "#,###" a count
         ' of 0 shows as blank, and a price of 0 leaves the count at 0.
-        If c급액 <> 0 Then c수량 = Math.Truncate(c비중 / c급액)
+        If c단가 <> 0 Then c수량 = Math.Truncate(c금액 / c단가)
 
         Label18.Text = Format(c수량, "#,###")
 
     End Sub
     Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged
-        Dim c급액 As Double
-        Dim c비중 As Double
+        Dim c단가 As Double
+        Dim c금액 As Double
         Dim c단위 As Double
         Dim c수량 As Double
 
@@ -282,7 +282,7 @@ Partial Public Class Form1
         End If
 
         If TextBox7.Text <> "" And IsNumeric(TextBox7.Text) = True Then
-            c급액 = CDbl(TextBox7.Text)
+            c단가 = CDbl(TextBox7.Text)
         End If
 
         If TextBox8.Text <> "" And IsNumeric(TextBox8.Text) = True Then
@@ -297,12 +297,12 @@ Partial Public Class Form1
                 c단위 = 100000000
             End If
 
-            c비중 = CDbl(TextBox8.Text) * c단위
+            c금액 = CDbl(TextBox8.Text) * c단위
         End If
 
         ' Same count as in TextBox7_TextChanged: the amount times the unit, divided by the price,
         ' truncated.
-        If c급액 <> 0 Then c수량 = Math.Truncate(c비중 / c급액)
+        If c단가 <> 0 Then c수량 = Math.Truncate(c금액 / c단가)
 
         Label18.Text = Format(c수량, "#,###")
 
@@ -455,7 +455,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Kosdak_Price()
         Dim nUnit As Double ''단위
-        Dim nQty As Double '버림부분
+        Dim nRemainder As Double '버림부분
         Dim dValue As Double
 
         If TextBox6.Text = "" Then
@@ -487,8 +487,8 @@ Partial Public Class Form1
         End Select
 
         ' Rounds down to a whole tick: 12,345 with a tick of 50 leaves 45, giving 12,300.
-        nQty = dValue Mod nUnit ''버림부분을 구함
-        dValue = dValue - nQty
+        nRemainder = dValue Mod nUnit ''버림부분을 구함
+        dValue = dValue - nRemainder
 
 
         TextBox6.Text = Format(CDec(dValue), "#,##0")
@@ -508,7 +508,7 @@ Partial Public Class Form1
     Private Sub Kospi_Price()
 
         Dim nUnit As Double ''단위
-        Dim nQty As Double '버림부분
+        Dim nRemainder As Double '버림부분
         Dim dValue As Double
 
         If TextBox6.Text = "" Then
@@ -541,8 +541,8 @@ Partial Public Class Form1
         End Select
 
         ' Rounds down to a whole tick: 123,456 with a tick of 500 leaves 456, giving 123,000.
-        nQty = dValue Mod nUnit ''버림부분을 구함
-        dValue = dValue - nQty
+        nRemainder = dValue Mod nUnit ''버림부분을 구함
+        dValue = dValue - nRemainder
 
 
         TextBox6.Text = Format(CDec(dValue), "#,##0")
